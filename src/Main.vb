@@ -1,0 +1,109 @@
+Public Class Main
+    Public RowCount As Long
+
+    Private Sub ButtonClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonClose.Click
+        Me.Close()
+    End Sub
+
+    Private Sub ButtonCalculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonCalculate.Click
+        FormatCurrency()
+        Try
+            RowCount = DataSet.Tables("Debts").Rows.Count
+            Dim Rows As DataRow
+            For Each Rows In DataSet.Tables("Debts").Rows
+                Rows.Item("Interest") = Financial.Im(CDbl(Rows.Item("APR")), 12) / 12
+                Rows.Item("Term") = Financial.Payoff(CDbl(Rows.Item("Amount")), CDbl(Rows.Item("APR")), CDbl(Rows.Item("Payment")), True)
+            Next
+        Catch
+            MsgBox("Missing Values")
+            Exit Sub
+        End Try
+        PaymentSchedule.Show()
+    End Sub
+
+    Private Sub DataGridView1_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataGridView1.SelectionChanged
+        FormatCurrency()
+    End Sub
+
+    Private Sub FormatCurrency()
+        Dim i As DataRow
+        For Each i In DataSet.Tables("Debts").Rows
+            If Not IsDBNull(i.Item("Amount")) Then
+                i.Item("Amount") = Format(i.Item("Amount"), "Currency")
+            End If
+            If Not IsDBNull(i.Item("Payment")) Then
+                i.Item("Payment") = Format(i.Item("Payment"), "Currency")
+            End If
+        Next
+    End Sub
+
+    Private Sub ButtonSummary_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Summary.Show()
+    End Sub
+
+    Private Sub ButtonGraph_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Graphs.Show()
+    End Sub
+
+    Private Sub Main_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+        Web.OpenWeb("http://www.software-vendor.example")
+    End Sub
+
+    Private Sub Main_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    End Sub
+
+    Public Sub ValidateLicense()
+        Try
+            Dim FolderPath As String
+            FolderPath = System.AppDomain.CurrentDomain.GetData("DataDirectory") & "License.Txt"
+            Dim LicenseReader As IO.StreamReader = New IO.StreamReader(FolderPath)
+            'Read the contents of the License.txt file
+            Dim LicenseNumber As String = LicenseReader.ReadLine
+            If LicenseNumber = Polyalphabetic.Encode(CPUID.GetCPUID(), "LICENSE_KEY_PLACEHOLDER") Then
+            Else
+                MsgBox("Invalid License File")
+                Me.Enabled = False
+                Me.WindowState = FormWindowState.Minimized
+                LicenseForm.Show()
+            End If
+        Catch
+            Me.Enabled = False
+            Me.WindowState = FormWindowState.Minimized
+            LicenseForm.Show()
+        End Try
+    End Sub
+
+    Public Sub ValidateDate()
+        Dim TodayDateExact As Date = My.Computer.Clock.LocalTime
+        Dim TodayDate As Date = TodayDateExact.Date
+        Dim Expiration As Date
+        Dim FolderPath As String
+        Dim LicenseDate As String
+        Try
+            FolderPath = System.AppDomain.CurrentDomain.GetData("DataDirectory") & "LicenseDate.Txt"
+            Dim LicenseReader As IO.StreamReader = New IO.StreamReader(FolderPath)
+            'Read the contents of the LicenseDate.txt file
+            LicenseDate = LicenseReader.ReadLine
+            Expiration = CDate(Polyalphabetic.Decode(LicenseDate, "LICENSE_KEY_PLACEHOLDER"))
+            If TodayDate <= Expiration Then
+            Else
+                Me.Close()
+            End If
+        Catch
+            Me.Close()
+        End Try
+    End Sub
+
+    Private Sub AddAmount_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddAmount.Leave
+        AddAmount.Text = Format(AddAmount.Text, "Currency")
+    End Sub
+
+    Private Sub ButtonPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonPrint.Click
+        FormUtilities.PrintForm(Me, 70, 70)
+    End Sub
+
+    Private Sub ButtonHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonHelp.Click
+        Web.OpenWeb("http://www.software-vendor.example/software/help.html")
+    End Sub
+
+End Class
