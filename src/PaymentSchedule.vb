@@ -106,6 +106,9 @@ Public Class PaymentSchedule
 
 
         DataGridView2.AutoGenerateColumns = True
+        ' Bound again, since Mono builds no columns when AutoGenerateColumns turns True.
+        DataGridView2.DataMember = ""
+        DataGridView2.DataMember = "Payments"
         DataGridView2.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.AllCells
 
         DataGridView2.Refresh()
@@ -203,13 +206,14 @@ Public Class PaymentSchedule
 
                 ' When a payment is more than the balance plus interest, it is cut to the payoff
                 ' amount and the surplus goes to the lowest-ranked debt still owing more than its
-                ' payment. For example, a balance of 30 at 0.01 with a payment of 100 pays 30.30
-                ' and passes 69.70 on. The raised payment stays in place for later months, so
-                ' freed payments roll forward.
+                ' payment; when no debt does, it goes to slot 0, which no debt uses. For example, a
+                ' balance of 30 at 0.01 with a payment of 100 pays 30.30 and passes 69.70 on. The
+                ' raised payment stays in place for later months, so freed payments roll forward.
                 If RC(i) > BB(i) * (1 + IR(i)) Then
 
                     TR = RC(i) - BB(i) * (1 + IR(i))
                     RC(i) = BB(i) * (1 + IR(i))
+                    N = 0
                     a = Main.RowCount
                     For j = 2 To Main.RowCount + 1
                         If PUP(j) < a And BB(j) - RC(j) > 0 Then
