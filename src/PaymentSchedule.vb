@@ -206,9 +206,10 @@ Public Class PaymentSchedule
 
                 ' When a payment is more than the balance plus interest, it is cut to the payoff
                 ' amount and the surplus goes to the lowest-ranked debt still owing more than its
-                ' payment; when no debt does, it goes to slot 0, which no debt uses. For example, a
-                ' balance of 30 at 0.01 with a payment of 100 pays 30.30 and passes 69.70 on. The
-                ' raised payment stays in place for later months, so freed payments roll forward.
+                ' payment. For example, a balance of 30 at 0.01 with a payment of 100 pays 30.30
+                ' and passes 69.70 on. The raised payment stays in place for later months, so
+                ' freed payments roll forward. When no debt still owes more than its payment, the
+                ' surplus goes to slot 0, which no debt uses.
                 If RC(i) > BB(i) * (1 + IR(i)) Then
 
                     TR = RC(i) - BB(i) * (1 + IR(i))
