@@ -50,6 +50,8 @@ Public Class Main
     End Sub
 
     Private Sub Main_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ValidateLicense()
+        ValidateDate()
     End Sub
 
     Public Sub ValidateLicense()
