@@ -30,7 +30,7 @@ Public Class PayoffTests
 
     <Fact>
     Sub TheLastPaymentDoesNotOverpay()
-        Calculate(New Object() {"Visa", "1000", 18, "100"}, New Object() {"Car", "5000", 6, "200"})
+        Calculate(Visa, Car)
 
         Dim payoff = Forms.PaymentSchedule.DataSet.Tables("Payoff").Rows.Cast(Of DataRow)
         Assert.Equal("$0.00", payoff.Last()("Total"))
