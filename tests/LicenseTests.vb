@@ -6,8 +6,8 @@ Public Class LicenseTests
     End Sub
 
     <Fact>
-    Sub WithNoLicenseMainIsDisabledAndTheLicenceWindowShowsTheProcessorID()
-        Forms.Main.ValidateLicense()
+    Sub AtStartWithNoLicenseMainIsDisabledAndTheLicenceWindowShowsTheProcessorID()
+        Forms.Main.Show()
 
         Assert.False(Forms.Main.Enabled)
         Assert.True(Forms.LicenseForm.Visible)

@@ -1,8 +1,8 @@
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
-''' Drives the program's windows for the tests. Main is never shown, since showing it runs the
-''' licence check, so the tests begin behind that check and raise Main's events directly.
+''' Drives the program's windows for the tests. Showing Main runs the licence check, so Main is
+''' shown only to test that check; the other tests begin behind it and raise Main's events directly.
 ''' </summary>
 Public MustInherit Class FormsTest
     Implements IDisposable
