@@ -12,18 +12,18 @@ Namespace System.Management
     End Class
 
     Public Class ManagementObject
-        Private ReadOnly Properties As New Dictionary(Of String, Object)(StringComparer.OrdinalIgnoreCase)
+        Private ReadOnly Name As String
+        Private ReadOnly Value As Object
 
-        Default Public ReadOnly Property Item(ByVal Name As String) As Object
+        Default Public ReadOnly Property Item(ByVal PropertyName As String) As Object
             Get
-                Dim v As Object = Nothing
-                Properties.TryGetValue(Name, v)
-                Return v
+                Return If(String.Equals(PropertyName, Name, StringComparison.OrdinalIgnoreCase), Value, Nothing)
             End Get
         End Property
 
         Friend Sub New(ByVal Name As String, ByVal Value As Object)
-            Properties(Name) = Value
+            Me.Name = Name
+            Me.Value = Value
         End Sub
     End Class
 
