@@ -61,6 +61,7 @@ Public Class Main
             Dim LicenseReader As IO.StreamReader = New IO.StreamReader(FolderPath)
             'Read the contents of the License.txt file
             Dim LicenseNumber As String = LicenseReader.ReadLine
+            LicenseReader.Close()
             If LicenseNumber = Polyalphabetic.Encode(CPUID.GetCPUID(), "LICENSE_KEY_PLACEHOLDER") Then
             Else
                 MsgBox("Invalid License File")

@@ -23,18 +23,22 @@ Public Class LicenseTests
     End Sub
 
     <Fact>
-    Sub RegisterWritesTheKeyAndRefusesAWrongOne()
-        Forms.Main.ValidateLicense()
-        Dim licence = Forms.LicenseForm
-        licence.TextBoxCode.Text = "WRONG-KEY-1234"
+    Sub RegisterWritesEachKeyOverTheLastAndRefusesAWrongOne()
+        IO.File.WriteAllText("License.Txt", "OLD-WRONG-KEY" & Environment.NewLine)
+        Assert.Equal({"Invalid License File"}, MessagesOf(Sub() Forms.Main.Show()))
 
-        Dim messages = MessagesOf(Sub() licence.ButtonRegister.PerformClick())
+        For Each key In {"NEW-KEY-77", "WRONG-KEY-1234"}
+            Dim licence = Forms.LicenseForm
+            licence.TextBoxCode.Text = key
 
-        Assert.Equal({"Invalid License File"}, messages)
-        Assert.Equal("WRONG-KEY-1234" & Environment.NewLine, IO.File.ReadAllText("License.Txt"))
-        Assert.True(licence.IsDisposed)
-        Assert.False(Forms.Main.Enabled)
-        Assert.True(Forms.LicenseForm.Visible)
+            Dim messages = MessagesOf(Sub() licence.ButtonRegister.PerformClick())
+
+            Assert.Equal({"Invalid License File"}, messages)
+            Assert.Equal(key & Environment.NewLine, IO.File.ReadAllText("License.Txt"))
+            Assert.True(licence.IsDisposed)
+            Assert.False(Forms.Main.Enabled)
+            Assert.True(Forms.LicenseForm.Visible)
+        Next
         IO.File.Delete("License.Txt")
     End Sub
 End Class
