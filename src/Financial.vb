@@ -6,7 +6,7 @@ Module Financial
     ''' </summary>
     Public Function Im(ByVal APR As Double, ByVal m As Long) As Double
         ' i(m) = m[(1+APR)^(1/m) - 1]
-        Im = (((1 + APR / 100) ^ (1 / m)) - 1) * 12
+        Im = (((1 + APR / 100) ^ (1 / m)) - 1) * m
 
     End Function
 
@@ -29,6 +29,6 @@ Module Financial
     End Function
     Public Function An(ByVal Payment As Double, ByVal N As Long, ByVal I As Double)
         'Present Value of Annuity
-        An = Payment * (1 / (1 + I) ^ N / I)
+        An = Payment * ((1 - 1 / (1 + I) ^ N) / I)
     End Function
 End Module

@@ -16,6 +16,11 @@ Public Class FinancialTests
     Sub SnIsTheFutureValueOfTheMonthlyPayments()
         Assert.Equal(1268.25, CDbl(Debt_Reducer.Financial.Sn(100, 12, 0.01)), 2)
     End Sub
+
+    <Fact>
+    Sub AnIsThePresentValueOfTheMonthlyPayments()
+        Assert.Equal(1125.51, CDbl(Debt_Reducer.Financial.An(100, 12, 0.01)), 2)
+    End Sub
 End Class
 
 Public Class PolyalphabeticTests
