@@ -10,8 +10,8 @@ Public Class Graphs
 
         With Chart1
             ' Series 0 holds Original and series 1 holds Payoff. The point count comes from the
-            ' Payoff rows, and each Payment value is used as the point index.
-            .OpenData(COD.Values, 1, PaymentSchedule.DataSet.Tables("Payoff").Rows.Count - 1)
+            ' longer of the two, and each Payment value is used as the point index.
+            .OpenData(COD.Values, 2, Math.Max(PaymentSchedule.DataSet.Tables("Original").Rows.Count, PaymentSchedule.DataSet.Tables("Payoff").Rows.Count) - 1)
             Dim dr As DataRow
             For Each dr In PaymentSchedule.DataSet.Tables("Original").Rows
                 ' Rows with a zero Total are skipped and left unset.

@@ -30,14 +30,13 @@ Namespace SoftwareFX.ChartFX.Lite
             Invalidate()
         End Sub
 
-        ' Values set past the size given to OpenData widen the chart rather than being lost.
+        ' A value set past the series and points given to OpenData is out of range.
         Public Property Value(ByVal SeriesIndex As Integer, ByVal Point As Integer) As Double
             Get
                 If SeriesIndex >= Series.Count OrElse Point >= Series(SeriesIndex).Count Then Return Double.NaN
                 Return Series(SeriesIndex)(Point)
             End Get
             Set(ByVal v As Double)
-                Grow(SeriesIndex, Point)
                 Series(SeriesIndex)(Point) = v
             End Set
         End Property
