@@ -209,7 +209,8 @@ Public Class PaymentSchedule
                 ' payment. For example, a balance of 30 at 0.01 with a payment of 100 pays 30.30
                 ' and passes 69.70 on. The raised payment stays in place for later months, so
                 ' freed payments roll forward. When no debt still owes more than its payment, the
-                ' surplus goes to slot 0, which no debt uses.
+                ' surplus goes to slot 0, which no debt uses. When the debt that takes it was
+                ' checked earlier this month, the check goes back to that debt to cap it too.
                 If RC(i) > BB(i) * (1 + IR(i)) Then
 
                     TR = RC(i) - BB(i) * (1 + IR(i))
@@ -224,6 +225,7 @@ Public Class PaymentSchedule
                     Next j
 
                     RC(N) = RC(N) + TR
+                    If N > 0 And N < i Then i = N - 1
                 End If
             Next i
 

@@ -37,4 +37,15 @@ Public Class PayoffTests
         Assert.All(payoff.SelectMany(Function(r) r.ItemArray.Skip(1)), Sub(b) Assert.True(CDbl(b) >= 0))
         Assert.True(CDbl(Forms.PaymentSchedule.TextBoxRepaid2.Text) < CDbl(Forms.PaymentSchedule.TextBoxRepaid1.Text))
     End Sub
+
+    <Fact>
+    Sub FreedPaymentsAreCappedOnADebtCheckedEarlierThatMonth()
+        ' The card, ranked 0 but second in the table, is paid off in month 1 and passes its
+        ' surplus to the store, which was checked first and now owes less than it is given.
+        Calculate({"Store", "120", 6, "100"}, {"Card", "50", 20, "100"})
+
+        Dim payoff = Forms.PaymentSchedule.DataSet.Tables("Payoff")
+        Assert.Equal({"$0.00", "$0.00", "$0.00"}, payoff.Rows(1).ItemArray.Skip(1).Select(Function(b) CStr(b)))
+        Assert.Equal("$171.35", Forms.PaymentSchedule.DataSet.Tables("Payments").Rows(0)("Total"))
+    End Sub
 End Class
