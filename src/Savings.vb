@@ -34,11 +34,13 @@ Public Class Savings
 
         'Calculate the total amount to save per month
         TotalPayment = 0
-        ' Columns before index 2 are skipped and only the first row is summed; an empty table
-        ' fails at Rows(0).
-        For J = 2 To PaymentSchedule.DataSet.Tables("Payments").Columns.Count - 1
-            TotalPayment += PaymentSchedule.DataSet.Tables("Payments").Rows(0).Item(J)
-        Next J
+        ' Columns before index 2 are skipped and only the first row is summed; with no payments
+        ' the total stays zero.
+        If PaymentSchedule.DataSet.Tables("Payments").Rows.Count > 0 Then
+            For J = 2 To PaymentSchedule.DataSet.Tables("Payments").Columns.Count - 1
+                TotalPayment += PaymentSchedule.DataSet.Tables("Payments").Rows(0).Item(J)
+            Next J
+        End If
         TextBoxPayment.Text = Format(TotalPayment, "Currency")
 
         'Calculate the total saving at retirement 

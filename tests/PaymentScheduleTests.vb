@@ -64,4 +64,20 @@ Public Class PaymentScheduleTests
             Assert.Equal("$154,384.28", .TextBoxSavings.Text)
         End With
     End Sub
+
+    <Fact>
+    Sub SavingsWithNoPaymentsToMakeSavesNothing()
+        Calculate({"Paid", "0", 6, "100"})
+        Forms.PaymentSchedule.ButtonSavings.PerformClick()
+        With Forms.Savings
+            .TextBoxAge.Text = "40"
+            .TextBoxRAge.Text = "65"
+            .TextBoxAPR.Text = "5"
+            .ButtonCalculate.PerformClick()
+
+            Assert.Equal("300", .TextBoxSaveN.Text)
+            Assert.Equal("$0.00", .TextBoxPayment.Text)
+            Assert.Equal("$0.00", .TextBoxSavings.Text)
+        End With
+    End Sub
 End Class
