@@ -29,6 +29,7 @@ Module FormUtilities
         'Send the Print screen key to the clipboard, then paste the screen into our Picture Box
         Windows.Forms.SendKeys.SendWait("%{PRTSC}")
         ' The image is whatever Alt+Print Screen put on the clipboard, which is the active window.
+        If PicForm.Image IsNot Nothing Then PicForm.Image.Dispose()
         PicForm.Image = CType(Windows.Forms.Clipboard.GetDataObject().GetData(Windows.Forms.DataFormats.Bitmap), System.Drawing.Bitmap)
 
         Try
