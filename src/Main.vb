@@ -13,6 +13,8 @@ Public Class Main
             For Each Rows In DataSet.Tables("Debts").Rows
                 Rows.Item("Interest") = Financial.Im(CDbl(Rows.Item("APR")), 12) / 12
                 Rows.Item("Term") = Financial.Payoff(CDbl(Rows.Item("Amount")), CDbl(Rows.Item("APR")), CDbl(Rows.Item("Payment")), True)
+                ' A payment that does not cover the interest never pays the debt off.
+                If CDbl(Rows.Item("Amount")) > 0 And CDbl(Rows.Item("Payment")) <= CDbl(Rows.Item("Amount")) * Rows.Item("Interest") Then Throw New ArithmeticException
             Next
         Catch
             MsgBox("Missing Values")

@@ -17,9 +17,11 @@ Public Class MainTests
         End With
     End Sub
 
-    <Fact>
-    Sub CalculateWithAFieldLeftEmptySaysMissingValues()
-        Dim messages = MessagesOf(Sub() Calculate(New Object() {"Visa", "1000", DBNull.Value, "100"}))
+    <Theory>
+    <InlineData(Nothing, "100")>
+    <InlineData(18, "10")>
+    Sub CalculateWithAFieldLeftEmptyOrAPaymentUnderTheInterestSaysMissingValues(ByVal APR As Object, ByVal Payment As String)
+        Dim messages = MessagesOf(Sub() Calculate(New Object() {"Visa", "1000", If(APR, DBNull.Value), Payment}))
 
         Assert.Equal({"Missing Values"}, messages)
         Assert.Empty(Application.OpenForms.OfType(Of PaymentSchedule))
