@@ -18,8 +18,8 @@ Module Financial
             i = Interest / 12
         End If
         ' For example, 1000 at i 0.01 with payment 100 gives about 10.59 payments. If Amount*i
-        ' reaches Payment, the result is not finite.
-        Payoff = (Math.Log(1 / (1 - Amount * i / Payment))) / Math.Log(1 + i)
+        ' reaches Payment, the result is not finite. At a zero rate it is Amount / Payment.
+        If i = 0 Then Payoff = Amount / Payment Else Payoff = (Math.Log(1 / (1 - Amount * i / Payment))) / Math.Log(1 + i)
 
     End Function
     Public Function Sn(ByVal Payment As Double, ByVal N As Long, ByVal I As Double)

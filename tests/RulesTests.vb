@@ -8,6 +8,7 @@ Public Class FinancialTests
     Sub PayoffCountsThePaymentsFromAnAprOrAMonthlyRate()
         Assert.Equal(10.56, Debt_Reducer.Financial.Payoff(1000, 12, 100), 2)
         Assert.Equal(10.59, Debt_Reducer.Financial.Payoff(1000, 0.12, 100, False), 2)
+        Assert.Equal(10, Debt_Reducer.Financial.Payoff(1000, 0, 100))
         ' A payment that only covers the interest never pays the debt off.
         Assert.True(Double.IsInfinity(Debt_Reducer.Financial.Payoff(1000, 0.12, 10, False)))
     End Sub
