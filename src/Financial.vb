@@ -24,8 +24,8 @@ Module Financial
     End Function
     Public Function Sn(ByVal Payment As Double, ByVal N As Long, ByVal I As Double)
         'Future Value of Annuity
-        'Geometric Sum
-        Sn = Payment * (((1 + I) ^ N - 1) / I)
+        'Geometric Sum, or N payments at a zero rate
+        If I = 0 Then Sn = Payment * N Else Sn = Payment * (((1 + I) ^ N - 1) / I)
     End Function
     Public Function An(ByVal Payment As Double, ByVal N As Long, ByVal I As Double)
         'Present Value of Annuity

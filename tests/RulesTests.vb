@@ -16,6 +16,7 @@ Public Class FinancialTests
     <Fact>
     Sub SnIsTheFutureValueOfTheMonthlyPayments()
         Assert.Equal(1268.25, CDbl(Debt_Reducer.Financial.Sn(100, 12, 0.01)), 2)
+        Assert.Equal(1200, CDbl(Debt_Reducer.Financial.Sn(100, 12, 0)))
     End Sub
 
     <Fact>
