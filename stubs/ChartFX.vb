@@ -23,7 +23,9 @@ Namespace SoftwareFX.ChartFX.Lite
 
         Public Sub OpenData(ByVal Kind As COD, ByVal NSeries As Integer, ByVal NPoints As Integer)
             Series.Clear()
-            Grow(NSeries - 1, NPoints - 1)
+            For s As Integer = 1 To NSeries
+                Series.Add(Enumerable.Repeat(Double.NaN, NPoints).ToList())
+            Next
         End Sub
 
         Public Sub CloseData(ByVal Kind As COD)
@@ -40,17 +42,6 @@ Namespace SoftwareFX.ChartFX.Lite
                 Series(SeriesIndex)(Point) = v
             End Set
         End Property
-
-        Private Sub Grow(ByVal LastSeries As Integer, ByVal LastPoint As Integer)
-            While Series.Count <= LastSeries
-                Series.Add(New List(Of Double))
-            End While
-            For Each s In Series
-                While s.Count <= LastPoint
-                    s.Add(Double.NaN)
-                End While
-            Next
-        End Sub
 
         Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
             MyBase.OnPaint(e)
