@@ -51,13 +51,7 @@ Public Class PaymentScheduleTests
     <Fact>
     Sub SavingsFillsMonthsPaymentAndSavings()
         Calculate(Visa, Car)
-        Forms.PaymentSchedule.ButtonSavings.PerformClick()
-        With Forms.Savings
-            .TextBoxAge.Text = "40"
-            .TextBoxRAge.Text = "65"
-            .TextBoxAPR.Text = "5"
-            .ButtonCalculate.PerformClick()
-
+        With SavingsFrom40To65At5Percent()
             ' 25 years less the 22 months of payments, saving the first month's $300.
             Assert.Equal("278", .TextBoxSaveN.Text)
             Assert.Equal("$300.00", .TextBoxPayment.Text)
@@ -68,16 +62,24 @@ Public Class PaymentScheduleTests
     <Fact>
     Sub SavingsWithNoPaymentsToMakeSavesNothing()
         Calculate({"Paid", "0", 6, "100"})
+        With SavingsFrom40To65At5Percent()
+            Assert.Equal("300", .TextBoxSaveN.Text)
+            Assert.Equal("$0.00", .TextBoxPayment.Text)
+            Assert.Equal("$0.00", .TextBoxSavings.Text)
+        End With
+    End Sub
+
+    ''' <summary>
+    ''' Opens Savings from the schedule and calculates it for ages 40 to 65 at 5%.
+    ''' </summary>
+    Private Function SavingsFrom40To65At5Percent() As Savings
         Forms.PaymentSchedule.ButtonSavings.PerformClick()
         With Forms.Savings
             .TextBoxAge.Text = "40"
             .TextBoxRAge.Text = "65"
             .TextBoxAPR.Text = "5"
             .ButtonCalculate.PerformClick()
-
-            Assert.Equal("300", .TextBoxSaveN.Text)
-            Assert.Equal("$0.00", .TextBoxPayment.Text)
-            Assert.Equal("$0.00", .TextBoxSavings.Text)
         End With
-    End Sub
+        Return Forms.Savings
+    End Function
 End Class
