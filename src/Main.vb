@@ -9,12 +9,12 @@ Public Class Main
         FormatCurrency()
         Try
             RowCount = DataSet.Tables("Debts").Rows.Count
-            Dim Rows As DataRow
-            For Each Rows In DataSet.Tables("Debts").Rows
-                Rows.Item("Interest") = Financial.Im(CDbl(Rows.Item("APR")), 12) / 12
-                Rows.Item("Term") = Financial.Payoff(CDbl(Rows.Item("Amount")), CDbl(Rows.Item("APR")), CDbl(Rows.Item("Payment")), True)
+            Dim Row As DataRow
+            For Each Row In DataSet.Tables("Debts").Rows
+                Row.Item("Interest") = Financial.Im(CDbl(Row.Item("APR")), 12) / 12
+                Row.Item("Term") = Financial.Payoff(CDbl(Row.Item("Amount")), CDbl(Row.Item("APR")), CDbl(Row.Item("Payment")), True)
                 ' A payment that does not cover the interest never pays the debt off.
-                If CDbl(Rows.Item("Amount")) > 0 And CDbl(Rows.Item("Payment")) <= CDbl(Rows.Item("Amount")) * Rows.Item("Interest") Then Throw New ArithmeticException
+                If CDbl(Row.Item("Amount")) > 0 And CDbl(Row.Item("Payment")) <= CDbl(Row.Item("Amount")) * Row.Item("Interest") Then Throw New ArithmeticException
             Next
         Catch
             MsgBox("Missing Values")
@@ -28,13 +28,13 @@ Public Class Main
     End Sub
 
     Private Sub FormatCurrency()
-        Dim i As DataRow
-        For Each i In DataSet.Tables("Debts").Rows
-            If Not IsDBNull(i.Item("Amount")) Then
-                i.Item("Amount") = Format(i.Item("Amount"), "Currency")
+        Dim Row As DataRow
+        For Each Row In DataSet.Tables("Debts").Rows
+            If Not IsDBNull(Row.Item("Amount")) Then
+                Row.Item("Amount") = Format(Row.Item("Amount"), "Currency")
             End If
-            If Not IsDBNull(i.Item("Payment")) Then
-                i.Item("Payment") = Format(i.Item("Payment"), "Currency")
+            If Not IsDBNull(Row.Item("Payment")) Then
+                Row.Item("Payment") = Format(Row.Item("Payment"), "Currency")
             End If
         Next
     End Sub
