@@ -7,7 +7,7 @@ Public Class PaymentSchedule
         Me.Close()
     End Sub
 
-    Private Sub Payments_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub PaymentSchedule_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Dim Debt As System.Int64
         Dim i As Integer, j As Integer, k As Integer, N As Integer
@@ -24,7 +24,7 @@ Public Class PaymentSchedule
         Dim Row4 As DataRow
         Dim TR As Double
         Dim IP() As Double, ib As Integer
-        Dim ih As Integer, NMN As System.Int64
+        Dim ih As Integer, PaymentIndex As System.Int64
 
 
         For i = 0 To Main.RowCount - 1
@@ -293,9 +293,9 @@ Public Class PaymentSchedule
         Next
 
 
-        For NMN = 0 To DataSet.Tables("Payments").Rows.Count - 1
+        For PaymentIndex = 0 To DataSet.Tables("Payments").Rows.Count - 1
 
-            TotalPayoff += DataSet.Tables("Payments").Rows(NMN).Item("Total")
+            TotalPayoff += DataSet.Tables("Payments").Rows(PaymentIndex).Item("Total")
 
         Next
 
